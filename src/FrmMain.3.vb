@@ -8,7 +8,7 @@ Partial Public Class FrmMain
     ''' number changes, every later cell is hidden.
     ''' </summary>
     Public Sub Set_Date()
-        Dim tmpDate As String
+        Dim tmpDate As Object
 
         ' The string is built as "year/MM/01", so SelectedIndex 0 gives "01" and 11 gives "12".
         ' With no selection, SelectedIndex is -1 and the month part becomes "00". txtYear.Text is
@@ -27,10 +27,10 @@ Partial Public Class FrmMain
                 ' Characters 9 and 10 are the day of the month. CInt drops the leading zero, so
                 ' "05" is shown as 5.
                 lblDay0.Text = CInt(Mid(Fa_Date(tmpDate), 9, 2))
-                ' DateAdd returns a Date, which is stored back into a String. From here on,
-                ' tmpDate is in the current culture's date format, so Fa_Date and Fa_Day must
-                ' accept that form as well as En_Date's result. The advance happens only after the
-                ' cell is filled, which keeps exactly one day per visible cell.
+                ' DateAdd returns a Date, which tmpDate keeps as a Date. From here on, tmpDate
+                ' holds a Date, so Fa_Date and Fa_Day must accept it as well as En_Date's text
+                ' result. The advance happens only after the cell is filled, which keeps exactly
+                ' one day per visible cell.
                 tmpDate = DateAdd(DateInterval.Day, 1, tmpDate)
                 lblDay0.Visible = True
 

@@ -788,6 +788,72 @@ Partial Public Class FrmMain
     End Function
 
 
+    Private Function Get_Current_Month_Vacations() As DataTable
+        Dim Cn As New OleDbConnection
+        Dim Cm As New OleDbCommand
+        Dim Da As New OleDbDataAdapter
+        Dim Ds As New DataSet
+        Try
+            Dim sSql As String
+            sSql = ""
+            sSql &= "SELECT FDate FROM Events" & vbCrLf
+            sSql &= "WHERE (Vacation <> 0) AND (FDate LIKE @FDate)" & vbCrLf
+
+
+            Cn.ConnectionString = ModGeneral.CnString
+            Cn.Open()
+            With Cm
+                .Connection = Cn
+                .CommandType = CommandType.Text
+                .CommandText = sSql
+                ' Every day of the year and month shown, as "1399/07/%".
+                .Parameters.AddWithValue("@FDate", txtYear.Text.Trim & "/" & Format(ListBox1.SelectedIndex + 1, "00") & "/%")
+            End With
+            Da.SelectCommand = Cm
+            Da.Fill(Ds)
+
+        Catch ex As Exception
+
+        Finally
+            If Cn.State = ConnectionState.Open Then Cn.Close()
+        End Try
+        Return Ds.Tables(0)
+    End Function
+
+
+    Private Function IsVacation(ByVal FDate_ As String) As Boolean
+        Dim Cn As New OleDbConnection
+        Dim Cm As New OleDbCommand
+        Dim res As Boolean = False
+
+
+        Try
+            Dim sSql As String
+            sSql = ""
+            sSql &= "SELECT COUNT(*) FROM Events" & vbCrLf
+            sSql &= "WHERE (FDate = @FDate) AND (Vacation <> 0)" & vbCrLf
+
+
+            Cn.ConnectionString = ModGeneral.CnString
+            Cn.Open()
+            With Cm
+                .Connection = Cn
+                .CommandType = CommandType.Text
+                .CommandText = sSql
+                .Parameters.AddWithValue("@FDate", FDate_)
+            End With
+            res = CInt(Cm.ExecuteScalar()) > 0
+
+        Catch ex As Exception
+
+        Finally
+            If Cn.State = ConnectionState.Open Then Cn.Close()
+        End Try
+
+        Return res
+    End Function
+
+
 #End Region '-----region----
 
 
