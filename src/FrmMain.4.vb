@@ -349,6 +349,10 @@ Partial Public Class FrmMain
 
     End Sub
 
+    Private Sub btnAboutUs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAboutUs.Click
+        MsgBox(Me.Text & vbCrLf & LinkLabel1.Text, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, btnAboutUs.Text)
+    End Sub
+
     Private Sub chkFilter_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkFilter.CheckedChanged
         MaskedTextBox1.Enabled = chkFilter.Checked
         MaskedTextBox2.Enabled = chkFilter.Checked
