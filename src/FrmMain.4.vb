@@ -447,9 +447,11 @@ Partial Public Class FrmMain
         ' must see the new year.
         txtYear.Text = tmp_str_.Substring(0, 4)
 
-        ' Setting SelectedIndex fires SelectedIndexChanged, which rebuilds the day labels before
-        ' they are searched below.
+        ' Setting SelectedIndex fires SelectedIndexChanged only when the month changes, so
+        ' Set_Date is called too: the day labels are rebuilt for the new year before they are
+        ' searched below.
         ListBox1.SelectedIndex = CLng(Mid(tmp_str_, 6, 2)) - 1
+        Set_Date()
 
 
         For Each ctrl As Windows.Forms.Control In PanelCalendar.Controls
