@@ -27,10 +27,10 @@ Partial Public Class FrmMain
                 ' Characters 9 and 10 are the day of the month. CInt drops the leading zero, so
                 ' "05" is shown as 5.
                 lblDay0.Text = CInt(Mid(Fa_Date(tmpDate), 9, 2))
-                ' DateAdd returns a Date, which tmpDate keeps as a Date. From here on, tmpDate
-                ' holds a Date, so Fa_Date and Fa_Day must accept it as well as En_Date's text
-                ' result. The advance happens only after the cell is filled, which keeps exactly
-                ' one day per visible cell.
+                ' DateAdd returns a Date, which tmpDate, an Object, keeps as a Date. From here
+                ' on, Fa_Date and Fa_Day are given that Date rather than En_Date's text, so both
+                ' forms must give the same answer. The advance happens only after the cell is
+                ' filled, which keeps exactly one day per visible cell.
                 tmpDate = DateAdd(DateInterval.Day, 1, tmpDate)
                 lblDay0.Visible = True
 
