@@ -14,11 +14,12 @@ Module ModGeneral
     ''' </summary>
     Public ReadOnly Property CnString As String
         Get
-            Dim dbFile As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Calendar.db")
+            Dim folder As String = AppDomain.CurrentDomain.BaseDirectory
+            Dim dbFile As String = Path.Combine(folder, "Calendar.db")
             Dim sCn As String = "Data Source=" & dbFile
             If Not File.Exists(dbFile) Then
                 Dim Cm As New OleDbCommand
-                Cm.CommandText = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Calendar.sql"))
+                Cm.CommandText = File.ReadAllText(Path.Combine(folder, "Calendar.sql"))
                 Cm.Connection = New OleDbConnection With {.ConnectionString = sCn}
                 Cm.Connection.Open()
                 Cm.ExecuteNonQuery()

@@ -5,6 +5,13 @@ Public Class JobTests
         ResetData()
     End Sub
 
+    ''' <summary>Notes on three dates, stored out of date order.</summary>
+    Private Sub AddThreeNotes()
+        AddNote("1404/02/10", "خرید کتاب")
+        AddNote("1403/06/01", "ورزش")
+        AddNote("1403/05/01", "خرید نان")
+    End Sub
+
     <Fact>
     Sub Start_ShowsTodayItsNoteTheSavedNotesAndTheSavedFilterTick()
         AddNote(TodayText(), "یادداشت امروز")
@@ -119,9 +126,7 @@ Public Class JobTests
 
     <Fact>
     Sub Search_FindsNotesTypedWithEitherYeh_InDateOrder()
-        AddNote("1404/02/10", "خرید کتاب")
-        AddNote("1403/06/01", "ورزش")
-        AddNote("1403/05/01", "خرید نان")
+        AddThreeNotes()
         Using f = Open()
             f.txtSearch.Text = "خر" & ChrW(&H64A) & "د"
             KeyDown(f.txtSearch, Keys.Enter)
@@ -131,9 +136,7 @@ Public Class JobTests
 
     <Fact>
     Sub DateFilter_ListsOnlyNotesBetweenTheDates_AndTheTickIsSaved()
-        AddNote("1404/02/10", "خرید کتاب")
-        AddNote("1403/06/01", "ورزش")
-        AddNote("1403/05/01", "خرید نان")
+        AddThreeNotes()
         Using f = Open()
             Assert.False(f.MaskedTextBox1.Enabled)
             Assert.Equal(TodayText(), f.MaskedTextBox1.Text)
@@ -150,9 +153,7 @@ Public Class JobTests
 
     <Fact>
     Sub Delete_AsksThenRemovesTheSelectedRowsNotes()
-        AddNote("1403/05/01", "یک")
-        AddNote("1403/06/01", "دو")
-        AddNote("1404/02/10", "سه")
+        AddThreeNotes()
         Using f = Open()
             f.DataGridView1.ClearSelection()
             f.DataGridView1.Rows(0).Selected = True
@@ -183,9 +184,7 @@ Public Class JobTests
 
     <Fact>
     Sub HomeAndEndInTheList_MoveToItsFirstAndLastRows()
-        AddNote("1403/05/01", "یک")
-        AddNote("1403/06/01", "دو")
-        AddNote("1404/02/10", "سه")
+        AddThreeNotes()
         Using f = Open()
             KeyDown(f.DataGridView1, Keys.End)
             Assert.Equal(2, f.DataGridView1.CurrentRow.Index)
