@@ -689,11 +689,13 @@ Partial Public Class FrmMain
             Da.Fill(Ds)
 
         Catch ex As Exception
-
+            Msg.Err(ex.Message)
+            Ds.Tables.Add()
         Finally
             If Cn.State = ConnectionState.Open Then Cn.Close()
         End Try
-        ' On any failure the exception is swallowed and the DataSet filled so far is returned.
+        ' On any failure the error is shown, and the DataSet still holds a table for the caller's
+        ' Tables(0): the rows filled so far, or none.
         Return Ds
     End Function
 
@@ -722,7 +724,9 @@ Partial Public Class FrmMain
             Da.Fill(Ds)
 
         Catch ex As Exception
-
+            ' An empty table is left for the caller's Tables(0). The error is not shown here: this
+            ' runs twice on each day click, and Select_ shows the same failure.
+            Ds.Tables.Add()
         Finally
             If Cn.State = ConnectionState.Open Then Cn.Close()
         End Try

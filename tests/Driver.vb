@@ -31,6 +31,16 @@ Module Driver
         Calendar.My.Settings.ChkFilterCalendar = False
     End Sub
 
+    ''' <summary>Runs the action while the table Calendar is away, so that its notes can't be read or written.</summary>
+    Sub WithoutNotesTable(ByVal action As Action)
+        Sql("ALTER TABLE Calendar RENAME TO Away")
+        Try
+            action()
+        Finally
+            Sql("ALTER TABLE Away RENAME TO Calendar")
+        End Try
+    End Sub
+
     Sub AddNote(ByVal fdate As String, ByVal des As String)
         Sql("INSERT INTO Calendar (FDate, Des) VALUES (@p0, @p1)", fdate, des)
     End Sub

@@ -81,6 +81,10 @@ Public Class JobTests
             Assert.Equal("خرید", f.txtDes.Text)
             Assert.False(f.txtDes.ReadOnly)
             Assert.Equal("1403/12/30", f.FarsiDateForReturn)
+            ' A day whose note can't be read is still selected, with no note.
+            WithoutNotesTable(Sub() Click(Cell(f, 29)))
+            Assert.Equal("1403/12/29", f.txtFa_Date.Text)
+            Assert.Equal("", f.txtDes.Text)
         End Using
     End Sub
 
@@ -131,6 +135,9 @@ Public Class JobTests
             f.txtSearch.Text = "خر" & ChrW(&H64A) & "د"
             KeyDown(f.txtSearch, Keys.Enter)
             Assert.Equal({"1403/05/01", "1404/02/10"}, GridDates(f))
+            ' A search that the database fails shows its error and an empty list.
+            WithoutNotesTable(Sub() Assert.StartsWith("خطا", AnswerMessageBox("OK", AddressOf f.btnSearch.PerformClick)))
+            Assert.Equal(0, f.DataGridView1.RowCount)
         End Using
     End Sub
 
