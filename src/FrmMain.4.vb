@@ -293,7 +293,7 @@ Partial Public Class FrmMain
             Save_Data()
 
         Catch ex As Exception
-
+            Msg.Err(ex.Message)
         Finally
 
             btnSave.Enabled = True
@@ -606,7 +606,8 @@ Partial Public Class FrmMain
             End With
             Cm.ExecuteNonQuery()
         Catch ex As Exception
-
+            ' Save_Data stops here, before Insert_, and btnSave_Click shows the error.
+            Throw
         Finally
             ' The connection is closed only if Open succeeded.
             If Cn.State = ConnectionState.Open Then Cn.Close()
@@ -635,7 +636,9 @@ Partial Public Class FrmMain
             End With
             Cm.ExecuteNonQuery()
         Catch ex As Exception
-
+            ' The old note is already deleted: btnSave_Click shows the error, and the text stays in
+            ' txtDes to be saved again.
+            Throw
         Finally
             If Cn.State = ConnectionState.Open Then Cn.Close()
         End Try
@@ -755,7 +758,7 @@ Partial Public Class FrmMain
             End With
             Cm.ExecuteNonQuery()
         Catch ex As Exception
-
+            Msg.Err(ex.Message)
         Finally
             If Cn.State = ConnectionState.Open Then Cn.Close()
         End Try

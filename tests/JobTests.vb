@@ -115,6 +115,14 @@ Public Class JobTests
             f.btnSave.PerformClick()
             Assert.Equal(0, f.DataGridView1.RowCount)
             Assert.Equal(0, Sql("SELECT * FROM Calendar").Rows.Count)
+            ' An insert that the database refuses, after the delete, shows its error.
+            Sql("CREATE TRIGGER NoInsert BEFORE INSERT ON Calendar BEGIN SELECT RAISE(FAIL, 'refused'); END")
+            Try
+                f.txtDes.Text = "جدید"
+                Assert.StartsWith("خطا", AnswerMessageBox("OK", AddressOf f.btnSave.PerformClick))
+            Finally
+                Sql("DROP TRIGGER NoInsert")
+            End Try
         End Using
     End Sub
 
