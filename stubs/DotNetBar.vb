@@ -1,5 +1,5 @@
 ' Stand-in for DevComponents.DotNetBar, which no registry here serves: plain WinForms controls with
-' only the members that frmMain.designer.vb sets. The colour scheme and style settings are kept but
+' only the members that FrmMain.Designer.vb sets. The colour scheme and style settings are kept but
 ' not drawn.
 
 Namespace DevComponents.DotNetBar

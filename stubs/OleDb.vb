@@ -1,6 +1,6 @@
-' Stand-in for the OLE DB classes that FrmMain.4.vb creates: the Access database engine can't be
-' had here, and Mono's System.Data.OleDb is not implemented. Declared in no namespace, these are the
-' classes that FrmMain.4.vb's New OleDbConnection etc. bind to. They hand on to SQLite
+' Stand-in for the OLE DB classes that FrmMain.Handlers.vb creates: the Access database engine can't
+' be had here, and Mono's System.Data.OleDb is not implemented. Declared in no namespace, these are
+' the classes that FrmMain.Handlers.vb's New OleDbConnection etc. bind to. They hand on to SQLite
 ' (Microsoft.Data.Sqlite), which runs the program's SQL as it is.
 
 ''' <summary>A connection to the SQLite database that ConnectionString names ("Data Source=file").</summary>
