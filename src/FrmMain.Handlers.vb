@@ -19,7 +19,7 @@ Partial Public Class FrmMain
 
 
     Private Sub Set_Vacation_Fore_Color()
-        Dim dt11 As DataTable
+        Dim vacations As DataTable
         Dim myday As String
         Dim i As Integer
         Dim ctrl As Object
@@ -29,15 +29,15 @@ Partial Public Class FrmMain
 
             ' Holidays are matched by day number against label text, so this must run after the
             ' grid labels hold the current month's numbers.
-            dt11 = Get_Current_Month_Vacations()
+            vacations = Get_Current_Month_Vacations()
 
-            For i = 0 To dt11.Rows.Count - 1
+            For i = 0 To vacations.Rows.Count - 1
 
 
                 ' FDate is stored as zero-padded yyyy/MM/dd, so characters 8-9 are the day. For
                 ' example, "1399/07/05" gives "05", and CInt turns it into "5" so it matches the
                 ' label text.
-                myday = dt11.Rows(i)("FDate").ToString.Substring(8, 2)
+                myday = vacations.Rows(i)("FDate").ToString.Substring(8, 2)
 
                 For Each ctrl In PanelCalendar.Controls
                     If TypeOf ctrl Is Windows.Forms.Label Then
@@ -90,7 +90,7 @@ Partial Public Class FrmMain
         Return res
     End Function
 
-    Private Sub Reset_Boderstyle_To_Noun()
+    Private Sub Reset_BorderStyle_To_None()
         lblDay0.BorderStyle = BorderStyle.None
         lblDay1.BorderStyle = BorderStyle.None
         lblDay2.BorderStyle = BorderStyle.None
@@ -245,7 +245,7 @@ Partial Public Class FrmMain
 
     Private Sub lblDay_Click_Public_Code(ByVal SelectedlblDay As System.Windows.Forms.Label)
 
-        Reset_Boderstyle_To_Noun()
+        Reset_BorderStyle_To_None()
 
         ' The highlight is applied after the reset, because the reset returns every label to
         ' LightGray with no border.
@@ -407,17 +407,17 @@ Partial Public Class FrmMain
         txtEvent.Text = Select_Event_By_FDate(txtFa_Date.Text.Trim())
 
 
-        Dim dt___ As New DataTable
-        dt___ = Select_By_FDate(txtFa_Date.Text.Trim()).Tables(0)
+        Dim notes As New DataTable
+        notes = Select_By_FDate(txtFa_Date.Text.Trim()).Tables(0)
 
-        If dt___.Rows.Count > 0 Then
+        If notes.Rows.Count > 0 Then
             ' Only the first matching row's Des is shown. Save_Data keeps one row per date.
-            txtDes.Text = dt___.Rows(0)("Des").ToString
+            txtDes.Text = notes.Rows(0)("Des").ToString
         Else
             txtDes.Text = ""
         End If
 
-        dt___ = Nothing
+        notes = Nothing
 
         ' Test_Date returns an empty string only for a valid date. The note box is editable only
         ' when a valid date is selected.
@@ -441,16 +441,16 @@ Partial Public Class FrmMain
 
         ' FDate is yyyy/MM/dd. For "1399/07/15", the year is "1399", Mid(6, 2) is month 7 (list
         ' index 6), and Mid(9, 2) is day 15.
-        Dim tmp_str_ As String = DataGridView1.CurrentRow.Cells(("FDate")).Value.ToString
+        Dim noteDate As String = DataGridView1.CurrentRow.Cells(("FDate")).Value.ToString
 
         ' The year is set before the month index. Changing SelectedIndex fires Set_Date, which
         ' must see the new year.
-        txtYear.Text = tmp_str_.Substring(0, 4)
+        txtYear.Text = noteDate.Substring(0, 4)
 
         ' Setting SelectedIndex fires SelectedIndexChanged only when the month changes, so
         ' Set_Date is called too: the day labels are rebuilt for the new year before they are
         ' searched below.
-        ListBox1.SelectedIndex = CLng(Mid(tmp_str_, 6, 2)) - 1
+        ListBox1.SelectedIndex = CLng(Mid(noteDate, 6, 2)) - 1
         Set_Date()
 
 
@@ -461,7 +461,7 @@ Partial Public Class FrmMain
                 Dim lbl As System.Windows.Forms.Label = CType(ctrl, System.Windows.Forms.Label)
 
 
-                If ((CDbl(lbl.Text) = CLng(Mid(tmp_str_, 9, 2))).ToString And lbl.Visible = True) Then
+                If ((CDbl(lbl.Text) = CLng(Mid(noteDate, 9, 2))).ToString And lbl.Visible = True) Then
 
                     lblDay_Click_Public_Code(lbl)
 

@@ -589,7 +589,7 @@ Partial Public Class FrmMain
         End If
         ' Runs after all 39 cells have been set, on every call, so the border reset applies to the
         ' newly filled grid whatever month was shown before.
-        Reset_Boderstyle_To_Noun()
+        Reset_BorderStyle_To_None()
     End Sub
 
 End Class
