@@ -254,7 +254,7 @@ Partial Public Class FrmMain
 
         ' Setting this text fires TextChanged, which fills the English date and loads the note.
         ' For example, year "1399", list index 0 and label "3" give "1399/01/03".
-        txtFa_Date.Text = txtYear.Text & "/" & Format(CInt(ListBox1.SelectedIndex) + 1, "00") & "/" & Format(CInt(SelectedlblDay.Text), "00")
+        txtFa_Date.Text = txtYear.Text & "/" & Format(ListBox1.SelectedIndex + 1, "00") & "/" & Format(CInt(SelectedlblDay.Text), "00")
 
 
         Return_Farsi_Date_To_Forms()
@@ -407,8 +407,7 @@ Partial Public Class FrmMain
         txtEvent.Text = Select_Event_By_FDate(txtFa_Date.Text.Trim())
 
 
-        Dim notes As New DataTable
-        notes = Select_By_FDate(txtFa_Date.Text.Trim()).Tables(0)
+        Dim notes As DataTable = Select_By_FDate(txtFa_Date.Text.Trim()).Tables(0)
 
         If notes.Rows.Count > 0 Then
             ' Only the first matching row's Des is shown. Save_Data keeps one row per date.
@@ -416,8 +415,6 @@ Partial Public Class FrmMain
         Else
             txtDes.Text = ""
         End If
-
-        notes = Nothing
 
         ' Test_Date returns an empty string only for a valid date. The note box is editable only
         ' when a valid date is selected.
@@ -441,7 +438,7 @@ Partial Public Class FrmMain
 
         ' FDate is yyyy/MM/dd. For "1399/07/15", the year is "1399", Mid(6, 2) is month 7 (list
         ' index 6), and Mid(9, 2) is day 15.
-        Dim noteDate As String = DataGridView1.CurrentRow.Cells(("FDate")).Value.ToString
+        Dim noteDate As String = DataGridView1.CurrentRow.Cells("FDate").Value.ToString
 
         ' The year is set before the month index. Changing SelectedIndex fires Set_Date, which
         ' must see the new year.
@@ -461,7 +458,7 @@ Partial Public Class FrmMain
                 Dim lbl As System.Windows.Forms.Label = CType(ctrl, System.Windows.Forms.Label)
 
 
-                If ((CDbl(lbl.Text) = CLng(Mid(noteDate, 9, 2))).ToString And lbl.Visible = True) Then
+                If CDbl(lbl.Text) = CLng(Mid(noteDate, 9, 2)) And lbl.Visible = True Then
 
                     lblDay_Click_Public_Code(lbl)
 

@@ -14,7 +14,7 @@ Partial Public Class FrmMain
         ' Fa_Date is read as a fixed-width string: year in characters 1-4, month in 6-7 and day in
         ' 9-10, as in "1402/07/05". Every Substring and Mid call in this method depends on that
         ' layout, so a change to Fa_Date's output format must be matched here.
-        txtYear.Text = Fa_Date(DateTime.Today).ToString.Substring(0, 4)
+        txtYear.Text = Fa_Date(DateTime.Today).Substring(0, 4)
 
 
         ' The list is cleared first so that a repeated call does not leave 24 months in it. The
@@ -35,7 +35,7 @@ Partial Public Class FrmMain
         ListBox1.Items.Add("اسفند")
         ' A month of "07" becomes 7 and selects index 6. If the month text is not a number, this
         ' line throws before any day cell is checked.
-        ListBox1.SelectedIndex = CInt(CLng(Mid(Fa_Date(DateTime.Today), 6, 2)) - 1)
+        ListBox1.SelectedIndex = CInt(Mid(Fa_Date(DateTime.Today), 6, 2)) - 1
 
         '____________________ show current day was selected_____________
         If Format(CInt(lblDay0.Text), "00") = Mid(Fa_Date(DateTime.Today), 9, 2) Then
